@@ -20,6 +20,7 @@ Public Class Form1
         ' restart.
         If Button1.Text = "Play again!" Then
             Application.Restart()
+            Exit Sub
         End If
 
         ' "Image vide" is only the designer's initial text, so the opponent always reloads on the
