@@ -11,7 +11,7 @@ Public Class Form1
         ' Reseeds Rnd from the system timer on every click.
         Randomize()
         Dim ReponseAdversaire As Integer
-        Dim ComponentResourceManager As New ComponentResourceManager(GetType(Form1))
+        Dim resources As New ComponentResourceManager(GetType(Form1))
         ' Rnd is in [0, 1), so this yields only 1 or 2. For example, 0.73 gives Int(2.46) = 2.
         ' What 1 or 2 means depends on the opponent's previous move.
         ReponseAdversaire = Int(2 * Rnd() + 1)
@@ -83,7 +83,7 @@ Public Class Form1
         ElseIf RadioButton1.Checked = True And Label5.Text = "Empty" And ChoixAdversaire.Text = "Pistolet" Then
             TextBox1.Text = "You couldn't fire with your empty magazine, and the opponent fired."
             Label7.Text = "You lose!"
-            My.Computer.Audio.Play(ComponentResourceManager.GetStream("SonPistolet"), AudioPlayMode.Background)
+            My.Computer.Audio.Play(resources.GetStream("SonPistolet"), AudioPlayMode.Background)
             Button1.Font = new Font(Button1.Font.Name, 18, Button1.Font.Style)
             Button1.Text = "Play again!"
             Exit Sub
@@ -91,12 +91,12 @@ Public Class Form1
         ElseIf RadioButton1.Checked = True And Label5.Text = "One bullet" And ChoixAdversaire.Text = "Bouclier" Then
             TextBox1.Text = "You shot, and the opponent parried."
             Label5.Text = "Empty"
-            My.Computer.Audio.Play(ComponentResourceManager.GetStream("SonBouclier"), AudioPlayMode.Background)
+            My.Computer.Audio.Play(resources.GetStream("SonBouclier"), AudioPlayMode.Background)
             Exit Sub
 
         ElseIf RadioButton1.Checked = True And Label5.Text = "One bullet" And ChoixAdversaire.Text = "Chargeur" Then
             TextBox1.Text = "You shot the opponent while he was reloading."
-            My.Computer.Audio.Play(ComponentResourceManager.GetStream("SonPistolet"), AudioPlayMode.Background)
+            My.Computer.Audio.Play(resources.GetStream("SonPistolet"), AudioPlayMode.Background)
             Label5.Text = "Empty"
             Label7.Text = "You win!"
             Button1.Font = new font(Button1.Font.Name, 18, Button1.Font.Style)
@@ -105,7 +105,7 @@ Public Class Form1
 
         ElseIf RadioButton1.Checked = True And Label5.Text = "One bullet" And ChoixAdversaire.Text = "Pistolet" Then
             TextBox1.Text = "You shot at each other!"
-            My.Computer.Audio.Play(ComponentResourceManager.GetStream("SonPistolet"), AudioPlayMode.Background)
+            My.Computer.Audio.Play(resources.GetStream("SonPistolet"), AudioPlayMode.Background)
             Label5.Text = "Empty"
             Label7.Text = "Tie!"
             Button1.Font = New Font(Button1.Font.Name, 18, Button1.Font.Style)
@@ -115,13 +115,13 @@ Public Class Form1
 
         If RadioButton2.Checked = True And ChoixAdversaire.Text = "Bouclier" Then
             TextBox1.Text = "You reloaded."
-            My.Computer.Audio.Play(ComponentResourceManager.GetStream("SonChargeur"), AudioPlayMode.Background)
+            My.Computer.Audio.Play(resources.GetStream("SonChargeur"), AudioPlayMode.Background)
             Label5.Text = "One bullet"
             Exit Sub
 
         ElseIf RadioButton2.Checked = True And ChoixAdversaire.Text = "Chargeur" Then
             TextBox1.Text = "You reloaded."
-             My.Computer.Audio.Play(ComponentResourceManager.GetStream("SonChargeur"), AudioPlayMode.Background)
+             My.Computer.Audio.Play(resources.GetStream("SonChargeur"), AudioPlayMode.Background)
             Label5.Text = "One bullet"
             Exit Sub
 
@@ -130,7 +130,7 @@ Public Class Form1
             Button1.Font = new Font(Button1.Font.Name, 18, Button1.Font.Style)
             Button1.Text = "Play again!"
             TextBox1.Text = "The opponent shot you while you were reloading."
-            My.Computer.Audio.Play(ComponentResourceManager.GetStream("SonPistolet"), AudioPlayMode.Background)
+            My.Computer.Audio.Play(resources.GetStream("SonPistolet"), AudioPlayMode.Background)
             ' The reload is recorded even though the round is lost.
             Label5.Text = "One bullet"
             Exit Sub
@@ -141,11 +141,11 @@ Public Class Form1
             Exit Sub
         ElseIf RadioButton3.Checked = True And ChoixAdversaire.Text = "Chargeur" Then
             TextBox1.Text = "You used the shield."
-            My.Computer.Audio.Play(ComponentResourceManager.GetStream("SonChargeur"), AudioPlayMode.Background)
+            My.Computer.Audio.Play(resources.GetStream("SonChargeur"), AudioPlayMode.Background)
             Exit Sub
         ElseIf RadioButton3.Checked = True And ChoixAdversaire.Text = "Pistolet" Then
             TextBox1.Text = "You parried the opponent's projectile with your shield."
-            My.Computer.Audio.Play(ComponentResourceManager.GetStream("SonBouclier"), AudioPlayMode.Background)
+            My.Computer.Audio.Play(resources.GetStream("SonBouclier"), AudioPlayMode.Background)
         End If
 
     End Sub
