@@ -84,7 +84,7 @@ Public Class Form1
             TextBox1.Text = "You couldn't fire with your empty magazine, and the opponent fired."
             Label7.Text = "You lose!"
             My.Computer.Audio.Play(resources.GetStream("SonPistolet"), AudioPlayMode.Background)
-            Button1.Font = new Font(Button1.Font.Name, 18, Button1.Font.Style)
+            Button1.Font = New Font(Button1.Font.Name, 18, Button1.Font.Style)
             Button1.Text = "Play again!"
             Exit Sub
 
@@ -99,7 +99,7 @@ Public Class Form1
             My.Computer.Audio.Play(resources.GetStream("SonPistolet"), AudioPlayMode.Background)
             Label5.Text = "Empty"
             Label7.Text = "You win!"
-            Button1.Font = new font(Button1.Font.Name, 18, Button1.Font.Style)
+            Button1.Font = New Font(Button1.Font.Name, 18, Button1.Font.Style)
             Button1.Text = "Play again!"
             Exit Sub
 
@@ -121,13 +121,13 @@ Public Class Form1
 
         ElseIf RadioButton2.Checked = True And ChoixAdversaire.Text = "Chargeur" Then
             TextBox1.Text = "You reloaded."
-             My.Computer.Audio.Play(resources.GetStream("SonChargeur"), AudioPlayMode.Background)
+            My.Computer.Audio.Play(resources.GetStream("SonChargeur"), AudioPlayMode.Background)
             Label5.Text = "One bullet"
             Exit Sub
 
         ElseIf RadioButton2.Checked = True And ChoixAdversaire.Text = "Pistolet" Then
             Label7.Text = "You lose!"
-            Button1.Font = new Font(Button1.Font.Name, 18, Button1.Font.Style)
+            Button1.Font = New Font(Button1.Font.Name, 18, Button1.Font.Style)
             Button1.Text = "Play again!"
             TextBox1.Text = "The opponent shot you while you were reloading."
             My.Computer.Audio.Play(resources.GetStream("SonPistolet"), AudioPlayMode.Background)
